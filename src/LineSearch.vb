@@ -1,0 +1,82 @@
+Imports System.Text.RegularExpressions
+
+Friend NotInheritable Class LineSearch
+
+	Friend Enum DatabaseField
+		Name
+		Signature
+	End Enum
+
+	Partial Friend NotInheritable Class Patterns
+		Private Sub New()
+		End Sub
+	End Class
+
+	''' <summary>
+	''' Returns the proper signature lines
+	''' </summary>
+	Friend Shared Function CandidateLines(ignore As String) As IEnumerable(Of String)
+		' Keeps a line only if KnownEnd matches and KnownBeginning does not. The query is lazy, so
+		' Count and the join each rerun the filter.
+		Dim lines =
+				From line As String In Patterns.NewLines.Split(ignore)
+				Where _
+					Not Patterns.KnownBeginning.IsMatch(line) AndAlso
+					Patterns.KnownEnd.IsMatch(line)
+				Select line.Trim(Environment.NewLine.ToCharArray)
+
+		Return lines
+	End Function
+
+	Friend Shared Function SortedJoin(signature As String, field As DatabaseField) As String
+		Dim signatureRegex As Regex
+
+		Select Case field
+			Case DatabaseField.Name
+				signatureRegex = Patterns.NameBeginning
+			Case DatabaseField.Signature
+				signatureRegex = Patterns.KnownEnd
+			Case Else
+				signatureRegex = Nothing
+		End Select
+
+		Dim lines As IEnumerable(Of String) = CandidateLines(signature)
+		' With no candidate lines the input comes back unchanged.
+		If lines.Count < 1 Then Return signature
+
+		' Order By is stable, so lines with equal keys keep their input order. Lines the pattern
+		' misses get an empty key and sort first.
+		Dim sortedLines =
+			From line In lines
+			Order By signatureRegex.Match(line).Value
+			Select line
+		Dim sortedSignature = String.Join(Environment.NewLine & Environment.NewLine, sortedLines)
+		Return sortedSignature
+	End Function
+
+	Friend Shared Function GroupedJoin(signature As String, field As DatabaseField) As String
+		Dim signatureRegex As Regex
+
+		Select Case field
+			Case DatabaseField.Name
+				signatureRegex = Patterns.NameBeginning
+			Case DatabaseField.Signature
+				signatureRegex = Patterns.KnownEnd
+			Case Else
+				signatureRegex = Nothing
+		End Select
+
+		Dim lines = CandidateLines(signature)
+		If lines.Count < 1 Then Return signature
+
+		'"one line per key thx"
+		Dim compressedLines =
+			From line In lines
+			Group line By signatureRegex.Match(line).Value Into Group
+			Select Group.First
+
+		' Each key keeps its first line, in order of first appearance.
+		Return String.Join(Environment.NewLine & Environment.NewLine, compressedLines)
+	End Function
+
+End Class

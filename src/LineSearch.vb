@@ -10,6 +10,11 @@ Friend NotInheritable Class LineSearch
 	Partial Friend NotInheritable Class Patterns
 		Private Sub New()
 		End Sub
+
+		Friend Shared ReadOnly NewLines As New Regex("(?:\r?\n){2,}")
+		Friend Shared ReadOnly KnownBeginning As New Regex("^\s*;")
+		Friend Shared ReadOnly KnownEnd As New Regex("signature\s*=.*\r?\n\s*ep_only\s*=\s*(?:true|false)", RegexOptions.IgnoreCase)
+		Friend Shared ReadOnly NameBeginning As New Regex("\[[^\]\r\n]*\]")
 	End Class
 
 	''' <summary>

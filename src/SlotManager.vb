@@ -17,6 +17,7 @@ Public NotInheritable Class SlotManager
     Private szEPS_Array() = {False, False, False, False, False, False, False, False, False, False}
 
     Private Sub SaveEntries(sender As Object, e As EventArgs)
+        SelectedDB = SlotBox.Text
         ' Only slots 1 through 10 are accepted. An empty selection (Val gives 0) or any value
         ' outside that range shows a message and saves nothing.
         If SelectedDB = String.Empty Or Val(SelectedDB) > 10 Or Val(SelectedDB) <= 0 Then

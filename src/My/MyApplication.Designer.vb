@@ -14,7 +14,7 @@
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.PEiD_UDB_Settings
+            Me.MainForm = Global.SlotManager
         End Sub
     End Class
 End Namespace

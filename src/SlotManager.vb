@@ -30,6 +30,14 @@ Public NotInheritable Class SlotManager
         SaveEntries()
     End Sub
 
+    Private Sub SortEntries(sender As Object, e As EventArgs)
+        SignatureBox.Text = LineSearch.SortedJoin(SignatureBox.Text, FieldBox.SelectedItem)
+    End Sub
+
+    Private Sub GroupEntries(sender As Object, e As EventArgs)
+        SignatureBox.Text = LineSearch.GroupedJoin(SignatureBox.Text, FieldBox.SelectedItem)
+    End Sub
+
     Public Sub SaveEntries()
 
         ' udbFileExists is set once when the instance is created, so a file that appears later is

@@ -8,6 +8,7 @@ Partial Class SlotManager
     Friend WithEvents FieldBox As System.Windows.Forms.ComboBox
     Friend WithEvents SortButton As System.Windows.Forms.Button
     Friend WithEvents GroupButton As System.Windows.Forms.Button
+    Friend WithEvents AboutButton As System.Windows.Forms.Button
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
@@ -17,6 +18,7 @@ Partial Class SlotManager
         Me.FieldBox = New System.Windows.Forms.ComboBox()
         Me.SortButton = New System.Windows.Forms.Button()
         Me.GroupButton = New System.Windows.Forms.Button()
+        Me.AboutButton = New System.Windows.Forms.Button()
         Me.SlotBox.Items.AddRange(New Object() {1, 2, 3, 4, 5, 6, 7, 8, 9, 10})
         Me.SlotBox.Location = New System.Drawing.Point(12, 12)
         Me.SlotBox.Size = New System.Drawing.Size(80, 21)
@@ -42,6 +44,10 @@ Partial Class SlotManager
         Me.GroupButton.Size = New System.Drawing.Size(85, 23)
         Me.GroupButton.Text = "One per key"
         AddHandler Me.GroupButton.Click, AddressOf GroupEntries
+        Me.AboutButton.Location = New System.Drawing.Point(457, 11)
+        Me.AboutButton.Size = New System.Drawing.Size(65, 23)
+        Me.AboutButton.Text = "About"
+        AddHandler Me.AboutButton.Click, AddressOf ShowAbout
         Me.ClientSize = New System.Drawing.Size(534, 352)
         Me.Controls.Add(Me.SlotBox)
         Me.Controls.Add(Me.SaveButton)
@@ -49,5 +55,6 @@ Partial Class SlotManager
         Me.Controls.Add(Me.FieldBox)
         Me.Controls.Add(Me.SortButton)
         Me.Controls.Add(Me.GroupButton)
+        Me.Controls.Add(Me.AboutButton)
     End Sub
 End Class

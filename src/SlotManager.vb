@@ -38,6 +38,10 @@ Public NotInheritable Class SlotManager
         SignatureBox.Text = LineSearch.GroupedJoin(SignatureBox.Text, FieldBox.SelectedItem)
     End Sub
 
+    Private Sub ShowAbout(sender As Object, e As EventArgs)
+        AboutHandlers.ShowDialog()
+    End Sub
+
     Public Sub SaveEntries()
 
         ' udbFileExists is set once when the instance is created, so a file that appears later is

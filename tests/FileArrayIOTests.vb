@@ -5,11 +5,11 @@ Public Class FileArrayIOTests
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
-        Dim names(9) As String
-        FileArrayIO.WriteFiles({"a", "b", "", "", "", "", "", "", "", ""}, 0, names)
+        Dim names(9) As String, entries = {"a", "b", "", "", "", "", "", "", "", ""}
+        FileArrayIO.WriteFiles(entries, 0, names)
         Assert.Empty(Directory.GetFiles(folder))
 
-        FileArrayIO.WriteFiles({"a", "b", "", "", "", "", "", "", "", ""}, 2, names)
+        FileArrayIO.WriteFiles(entries, 2, names)
         Dim exists(9) As Object, found(9) As Object
         FileArrayIO.CheckFiles(exists, found)
         Assert.Equal(New Object() {True, True, False, False, False, False, False, False, False, False}, exists)

@@ -24,9 +24,8 @@ Public NotInheritable Class SlotManager
             MsgBox("")
             Exit Sub
         End If
-        ' The True argument appends the selected slot to the file instead of replacing its
-        ' contents.
-        My.Computer.FileSystem.WriteAllText("", SelectedDB, True)
+        ' The False argument replaces the file's contents with the selected slot.
+        My.Computer.FileSystem.WriteAllText("", SelectedDB, False)
         SaveEntries()
     End Sub
 

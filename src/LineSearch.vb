@@ -20,11 +20,11 @@ Friend NotInheritable Class LineSearch
 	''' <summary>
 	''' Returns the proper signature lines
 	''' </summary>
-	Friend Shared Function CandidateLines(ignore As String) As IEnumerable(Of String)
+	Friend Shared Function CandidateLines(signature As String) As IEnumerable(Of String)
 		' Keeps a line only if KnownEnd matches and KnownBeginning does not. The query is lazy, so
 		' Count and the join each rerun the filter.
 		Dim lines =
-				From line As String In Patterns.NewLines.Split(ignore)
+				From line As String In Patterns.NewLines.Split(signature)
 				Where _
 					Not Patterns.KnownBeginning.IsMatch(line) AndAlso
 					Patterns.KnownEnd.IsMatch(line)

@@ -23,14 +23,11 @@ Friend NotInheritable Class LineSearch
 	Friend Shared Function CandidateLines(signature As String) As IEnumerable(Of String)
 		' Keeps a line only if KnownEnd matches and KnownBeginning does not. The query is lazy, so
 		' Count and the join each rerun the filter.
-		Dim lines =
-				From line As String In Patterns.NewLines.Split(signature)
+		Return From line As String In Patterns.NewLines.Split(signature)
 				Where _
 					Not Patterns.KnownBeginning.IsMatch(line) AndAlso
 					Patterns.KnownEnd.IsMatch(line)
 				Select line.Trim(Environment.NewLine.ToCharArray)
-
-		Return lines
 	End Function
 
 	Friend Shared Function SortedJoin(signature As String, field As DatabaseField) As String
@@ -55,8 +52,7 @@ Friend NotInheritable Class LineSearch
 			From line In lines
 			Order By signatureRegex.Match(line).Value
 			Select line
-		Dim sortedSignature = String.Join(Environment.NewLine & Environment.NewLine, sortedLines)
-		Return sortedSignature
+		Return String.Join(Environment.NewLine & Environment.NewLine, sortedLines)
 	End Function
 
 	Friend Shared Function GroupedJoin(signature As String, field As DatabaseField) As String
@@ -74,7 +70,6 @@ Friend NotInheritable Class LineSearch
 		Dim lines = CandidateLines(signature)
 		If lines.Count < 1 Then Return signature
 
-		'"one line per key thx"
 		Dim compressedLines =
 			From line In lines
 			Group line By signatureRegex.Match(line).Value Into Group
